@@ -49,7 +49,7 @@ Public Class FormTests
         Assert.False(form.Visible)
         Assert.True(DefaultForm(GetType(MethodOneFailsForm)).Visible)
         form.Show()
-        CallProtected(form, "OnKeyPress", New KeyPressEventArgs(ChrW(27)))
+        CallProtected(form, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Escape)))
         Assert.False(form.Visible)
         Assert.True(DefaultForm(GetType(IntroForm)).Visible)
     End Sub
